@@ -11,8 +11,8 @@ Public Class BaseDatos
     Public var_conexionFPRO2 As New OdbcConnection
     Public var_cadenaconexionVFPRO2 As String = ConfigurationManager.ConnectionStrings("FPROConnectionString2").ConnectionString
     Public Sub abrirconexionFPRO2()
-        var_conexionFPRO2.ConnectionString = var_cadenaconexionVFPRO2
         If var_conexionFPRO2.State = ConnectionState.Closed Then
+            var_conexionFPRO2.ConnectionString = var_cadenaconexionVFPRO2
             var_conexionFPRO2.Open()
         End If
     End Sub

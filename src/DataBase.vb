@@ -13,8 +13,8 @@ Module DataBase
     Public var_cadenaconexionVFPRO2 As String = ConfigurationManager.ConnectionStrings("FPROConnectionString2").ConnectionString
     Public var_adaptadorVFPRO2 As New OdbcDataAdapter
     Public Sub abrirconexionFPRO2()
-        var_conexionFPRO2.ConnectionString = var_cadenaconexionVFPRO2
         If var_conexionFPRO2.State = ConnectionState.Closed Then
+            var_conexionFPRO2.ConnectionString = var_cadenaconexionVFPRO2
             var_conexionFPRO2.Open()
         End If
     End Sub
