@@ -2,7 +2,7 @@
 ' here): only the members Form1.Designer.vb sets. Once shown with AutoRender on, it reads the
 ' report definition that RenderSettings.DefinitionUri names ("/Assembly;component/Name", the
 ' resource Name of that assembly), calls the data source the definition names and shows the
-' records it returns as rows of a grid, one column for each field of the definition.
+' records it returns as rows of a grilla, one column for each field of the definition.
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports System.Xml
@@ -24,10 +24,10 @@ Namespace Infragistics.Win.UltraWinReportViewer
     Public Class UltraReportViewer
         Inherits UserControl
 
-        Private ReadOnly grid As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
+        Private ReadOnly grilla As New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False}
 
         Public Sub New()
-            Controls.Add(grid)
+            Controls.Add(grilla)
         End Sub
 
         Public Property AutoRender As Boolean
@@ -56,10 +56,10 @@ Namespace Infragistics.Win.UltraWinReportViewer
             Dim registros = CType(tipo.GetMethod(origen.GetAttribute("Method")).Invoke(Activator.CreateInstance(tipo), Nothing), IEnumerable)
             Dim campos = definicion.SelectNodes("/Report/Field").Cast(Of XmlElement)().Select(Function(campo) tipo.GetProperty(campo.GetAttribute("Name"))).ToList()
             For Each campo In campos
-                grid.Columns.Add(campo.Name, campo.Name)
+                grilla.Columns.Add(campo.Name, campo.Name)
             Next
             For Each registro In registros
-                grid.Rows.Add(campos.Select(Function(campo) campo.GetValue(registro)).ToArray())
+                grilla.Rows.Add(campos.Select(Function(campo) campo.GetValue(registro)).ToArray())
             Next
         End Sub
     End Class
