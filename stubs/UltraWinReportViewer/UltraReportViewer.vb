@@ -2,7 +2,7 @@
 ' here): only the members Form1.Designer.vb sets. Once shown with AutoRender on, it reads the
 ' report definition that RenderSettings.DefinitionUri names ("/Assembly;component/Name", the
 ' resource Name of that assembly), calls the data source the definition names and shows the
-' records it returns as rows of a grilla, one column for each field of the definition.
+' records it returns as rows of a grid, one column for each field of the definition.
 Imports System.Reflection
 Imports System.Windows.Forms
 Imports System.Xml
