@@ -15,7 +15,6 @@ Public Class ReportesTests
         Assert.Equal("PRIMER DIA", primero.Nombre)
         Assert.Equal("08:00:01", primero.Hora)
         Assert.Equal(1500.25, primero.Mtoefeso)
-        Assert.Equal(2, primero.NumReg)
         Assert.Equal(New Date(2012, 8, 3), primero.Fechaact)
         Assert.Equal({"PRIMER DIA", "ULTIMO DIA"}, reportes.Select(Function(r) r.Nombre))
         Assert.All(reportes, Sub(r) Assert.Equal(2, r.NumReg))
